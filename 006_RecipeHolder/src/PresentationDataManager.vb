@@ -1,0 +1,3 @@
+Public Class PresentationDataManager
+
+End Class
