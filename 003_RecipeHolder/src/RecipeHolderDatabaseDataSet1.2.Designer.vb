@@ -1,7 +1,8 @@
 Option Strict Off
 Option Explicit On
+Namespace Global.EntitiesLayer
 
-Partial Public Class RecipeHolderDatabaseDataSet1
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class AccountsDataTable
@@ -205,7 +206,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+            Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -273,8 +274,8 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
      Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CourseTypesDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CourseTypesRow)
+    Partial Public Class CoursesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CoursesRow)
         
         Private columnCourseTypeID As Global.System.Data.DataColumn
         
@@ -283,7 +284,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "CourseTypes"
+            Me.TableName = "Courses"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -335,49 +336,49 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CourseTypesRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CoursesRow
             Get
-                Return CType(Me.Rows(index),CourseTypesRow)
+                Return CType(Me.Rows(index),CoursesRow)
             End Get
         End Property
         
-        Public Event CourseTypesRowChanging As CourseTypesRowChangeEventHandler
+        Public Event CoursesRowChanging As CoursesRowChangeEventHandler
         
-        Public Event CourseTypesRowChanged As CourseTypesRowChangeEventHandler
+        Public Event CoursesRowChanged As CoursesRowChangeEventHandler
         
-        Public Event CourseTypesRowDeleting As CourseTypesRowChangeEventHandler
+        Public Event CoursesRowDeleting As CoursesRowChangeEventHandler
         
-        Public Event CourseTypesRowDeleted As CourseTypesRowChangeEventHandler
+        Public Event CoursesRowDeleted As CoursesRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Sub AddCourseTypesRow(ByVal row As CourseTypesRow)
+        Public Overloads Sub AddCoursesRow(ByVal row As CoursesRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddCourseTypesRow(ByVal Name As String) As CourseTypesRow
-            Dim rowCourseTypesRow As CourseTypesRow = CType(Me.NewRow,CourseTypesRow)
+        Public Overloads Function AddCoursesRow(ByVal Name As String) As CoursesRow
+            Dim rowCoursesRow As CoursesRow = CType(Me.NewRow,CoursesRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, Name}
-            rowCourseTypesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCourseTypesRow)
-            Return rowCourseTypesRow
+            rowCoursesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCoursesRow)
+            Return rowCoursesRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function FindByCourseTypeID(ByVal CourseTypeID As Integer) As CourseTypesRow
-            Return CType(Me.Rows.Find(New Object() {CourseTypeID}),CourseTypesRow)
+        Public Function FindByCourseTypeID(ByVal CourseTypeID As Integer) As CoursesRow
+            Return CType(Me.Rows.Find(New Object() {CourseTypeID}),CoursesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As CourseTypesDataTable = CType(MyBase.Clone,CourseTypesDataTable)
+            Dim cln As CoursesDataTable = CType(MyBase.Clone,CoursesDataTable)
             cln.InitVars
             Return cln
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CourseTypesDataTable()
+            Return New CoursesDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -404,57 +405,58 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewCourseTypesRow() As CourseTypesRow
-            Return CType(Me.NewRow,CourseTypesRow)
+        Public Function NewCoursesRow() As CoursesRow
+            Return CType(Me.NewRow,CoursesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CourseTypesRow(builder)
+            Return New CoursesRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CourseTypesRow)
+            Return GetType(CoursesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.CourseTypesRowChangedEvent) Is Nothing) Then
-                RaiseEvent CourseTypesRowChanged(Me, New CourseTypesRowChangeEvent(CType(e.Row,CourseTypesRow), e.Action))
+            If (Not (Me.CoursesRowChangedEvent) Is Nothing) Then
+                RaiseEvent CoursesRowChanged(Me, New CoursesRowChangeEvent(CType(e.Row,CoursesRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.CourseTypesRowChangingEvent) Is Nothing) Then
-                RaiseEvent CourseTypesRowChanging(Me, New CourseTypesRowChangeEvent(CType(e.Row,CourseTypesRow), e.Action))
+            If (Not (Me.CoursesRowChangingEvent) Is Nothing) Then
+                RaiseEvent CoursesRowChanging(Me, New CoursesRowChangeEvent(CType(e.Row,CoursesRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.CourseTypesRowDeletedEvent) Is Nothing) Then
-                RaiseEvent CourseTypesRowDeleted(Me, New CourseTypesRowChangeEvent(CType(e.Row,CourseTypesRow), e.Action))
+            If (Not (Me.CoursesRowDeletedEvent) Is Nothing) Then
+                RaiseEvent CoursesRowDeleted(Me, New CoursesRowChangeEvent(CType(e.Row,CoursesRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.CourseTypesRowDeletingEvent) Is Nothing) Then
-                RaiseEvent CourseTypesRowDeleting(Me, New CourseTypesRowChangeEvent(CType(e.Row,CourseTypesRow), e.Action))
+            If (Not (Me.CoursesRowDeletingEvent) Is Nothing) Then
+                RaiseEvent CoursesRowDeleting(Me, New CoursesRowChangeEvent(CType(e.Row,CoursesRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveCourseTypesRow(ByVal row As CourseTypesRow)
+        Public Sub RemoveCoursesRow(ByVal row As CoursesRow)
             Me.Rows.Remove(row)
         End Sub
         
     End Class
     
 End Class
+End Namespace

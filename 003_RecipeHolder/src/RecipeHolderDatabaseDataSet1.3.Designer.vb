@@ -1,17 +1,18 @@
 Option Strict Off
 Option Explicit On
+Namespace Global.EntitiesLayer
 
-Partial Public Class RecipeHolderDatabaseDataSet1
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CourseTypesDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CourseTypesRow)
+    Partial Public Class CoursesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CoursesRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+            Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -29,7 +30,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "CourseTypesDataTable"
+            attribute2.FixedValue = "CoursesDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -265,7 +266,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+            Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -513,3 +514,4 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     End Class
     
 End Class
+End Namespace

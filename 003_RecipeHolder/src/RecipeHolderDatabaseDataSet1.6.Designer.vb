@@ -1,7 +1,8 @@
 Option Strict Off
 Option Explicit On
+Namespace Global.EntitiesLayer
 
-Partial Public Class RecipeHolderDatabaseDataSet1
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class RecipeIngredientDataTable
@@ -11,7 +12,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+            Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -245,11 +246,11 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddRecipesRow(ByVal parentCourseTypesRowByFK_Recipes_CourseTypes As CourseTypesRow, ByVal parentCuisineTypesRowByFK_Recipes_CuisineTypes As CuisineTypesRow, ByVal parentAccountsRowByFK_Recipes_Accounts As AccountsRow, ByVal Name As String, ByVal PreparationTime As Integer, ByVal Directions As String, ByVal CookTime As Integer, ByVal Photo() As Byte, ByVal Temperature As Integer) As RecipesRow
+        Public Overloads Function AddRecipesRow(ByVal parentCoursesRowByFK_Recipes_Courses As CoursesRow, ByVal parentCuisineTypesRowByFK_Recipes_CuisineTypes As CuisineTypesRow, ByVal parentAccountsRowByFK_Recipes_Accounts As AccountsRow, ByVal Name As String, ByVal PreparationTime As Integer, ByVal Directions As String, ByVal CookTime As Integer, ByVal Photo() As Byte, ByVal Temperature As Integer) As RecipesRow
             Dim rowRecipesRow As RecipesRow = CType(Me.NewRow,RecipesRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, Nothing, Name, PreparationTime, Directions, CookTime, Photo, Temperature}
-            If (Not (parentCourseTypesRowByFK_Recipes_CourseTypes) Is Nothing) Then
-                columnValuesArray(1) = parentCourseTypesRowByFK_Recipes_CourseTypes(0)
+            If (Not (parentCoursesRowByFK_Recipes_Courses) Is Nothing) Then
+                columnValuesArray(1) = parentCoursesRowByFK_Recipes_Courses(0)
             End If
             If (Not (parentCuisineTypesRowByFK_Recipes_CuisineTypes) Is Nothing) Then
                 columnValuesArray(2) = parentCuisineTypesRowByFK_Recipes_CuisineTypes(0)
@@ -389,7 +390,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+            Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -567,3 +568,4 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     End Class
     
 End Class
+End Namespace

@@ -1,7 +1,8 @@
 Option Strict Off
 Option Explicit On
+Namespace Global.EntitiesLayer
 
-Partial Public Class RecipeHolderDatabaseDataSet1
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class UnitMeasurementsDataTable
@@ -98,7 +99,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+            Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
@@ -311,43 +312,43 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     '''Represents strongly named DataRow class.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class CourseTypesRow
+    Public Class CoursesRow
         Inherits Global.System.Data.DataRow
         
-        Private tableCourseTypes As CourseTypesDataTable
+        Private tableCourses As CoursesDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableCourseTypes = CType(Me.Table,CourseTypesDataTable)
+            Me.tableCourses = CType(Me.Table,CoursesDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CourseTypeID() As Integer
             Get
-                Return CType(Me(Me.tableCourseTypes.CourseTypeIDColumn),Integer)
+                Return CType(Me(Me.tableCourses.CourseTypeIDColumn),Integer)
             End Get
             Set
-                Me(Me.tableCourseTypes.CourseTypeIDColumn) = value
+                Me(Me.tableCourses.CourseTypeIDColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Name() As String
             Get
-                Return CType(Me(Me.tableCourseTypes.NameColumn),String)
+                Return CType(Me(Me.tableCourses.NameColumn),String)
             End Get
             Set
-                Me(Me.tableCourseTypes.NameColumn) = value
+                Me(Me.tableCourses.NameColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function GetRecipesRows() As RecipesRow()
-            If (Me.Table.ChildRelations("FK_Recipes_CourseTypes") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_Recipes_Courses") Is Nothing) Then
                 Return New RecipesRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_Recipes_CourseTypes")),RecipesRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_Recipes_Courses")),RecipesRow())
             End If
         End Function
     End Class
@@ -657,3 +658,4 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     End Class
     
 End Class
+End Namespace

@@ -1,7 +1,8 @@
 Option Strict Off
 Option Explicit On
+Namespace Global.EntitiesLayer
 
-Partial Public Class RecipeHolderDatabaseDataSet1
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class NutritionDetailsRow
@@ -496,12 +497,12 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property CourseTypesRow() As CourseTypesRow
+        Public Property CoursesRow() As CoursesRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_Recipes_CourseTypes")),CourseTypesRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_Recipes_Courses")),CoursesRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_Recipes_CourseTypes"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_Recipes_Courses"))
             End Set
         End Property
         
@@ -636,22 +637,22 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class CourseTypesRowChangeEvent
+    Public Class CoursesRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As CourseTypesRow
+        Private eventRow As CoursesRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As CourseTypesRow, ByVal action As Global.System.Data.DataRowAction)
+        Public Sub New(ByVal row As CoursesRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
             Me.eventRow = row
             Me.eventAction = action
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As CourseTypesRow
+        Public ReadOnly Property Row() As CoursesRow
             Get
                 Return Me.eventRow
             End Get
@@ -732,3 +733,4 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     End Class
     
 End Class
+End Namespace

@@ -1,9 +1,10 @@
-Partial Public Class RecipeHolderDatabaseDataSet1
+Namespace Global.EntitiesLayer
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     Public Delegate Sub AccountsRowChangeEventHandler(ByVal sender As Object, ByVal e As AccountsRowChangeEvent)
     
-    Public Delegate Sub CourseTypesRowChangeEventHandler(ByVal sender As Object, ByVal e As CourseTypesRowChangeEvent)
+    Public Delegate Sub CoursesRowChangeEventHandler(ByVal sender As Object, ByVal e As CoursesRowChangeEvent)
     
     Public Delegate Sub CuisineTypesRowChangeEventHandler(ByVal sender As Object, ByVal e As CuisineTypesRowChangeEvent)
     
@@ -184,3 +185,4 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         End Property
     End Class
 End Class
+End Namespace

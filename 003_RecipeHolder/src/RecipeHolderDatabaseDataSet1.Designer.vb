@@ -1,19 +1,20 @@
 Option Strict Off
 Option Explicit On
+Namespace Global.EntitiesLayer
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
  System.Serializable(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.ComponentModel.ToolboxItem(true),  _
  System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- System.Xml.Serialization.XmlRootAttribute("RecipeHolderDatabaseDataSet1"),  _
+ System.Xml.Serialization.XmlRootAttribute("RecipeHolderDatabaseDataSet"),  _
  System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
-Partial Public Class RecipeHolderDatabaseDataSet1
+Partial Public Class RecipeHolderDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     Private tableAccounts As AccountsDataTable
     
-    Private tableCourseTypes As CourseTypesDataTable
+    Private tableCourses As CoursesDataTable
     
     Private tableCuisineTypes As CuisineTypesDataTable
     
@@ -41,7 +42,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     
     Private relationFK_Recipes_Accounts As Global.System.Data.DataRelation
     
-    Private relationFK_Recipes_CourseTypes As Global.System.Data.DataRelation
+    Private relationFK_Recipes_Courses As Global.System.Data.DataRelation
     
     Private relationFK_Recipes_CuisineTypes As Global.System.Data.DataRelation
     
@@ -75,8 +76,8 @@ Partial Public Class RecipeHolderDatabaseDataSet1
             If (Not (ds.Tables("Accounts")) Is Nothing) Then
                 MyBase.Tables.Add(New AccountsDataTable(ds.Tables("Accounts")))
             End If
-            If (Not (ds.Tables("CourseTypes")) Is Nothing) Then
-                MyBase.Tables.Add(New CourseTypesDataTable(ds.Tables("CourseTypes")))
+            If (Not (ds.Tables("Courses")) Is Nothing) Then
+                MyBase.Tables.Add(New CoursesDataTable(ds.Tables("Courses")))
             End If
             If (Not (ds.Tables("CuisineTypes")) Is Nothing) Then
                 MyBase.Tables.Add(New CuisineTypesDataTable(ds.Tables("CuisineTypes")))
@@ -99,6 +100,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
             If (Not (ds.Tables("UnitMeasurements")) Is Nothing) Then
                 MyBase.Tables.Add(New UnitMeasurementsDataTable(ds.Tables("UnitMeasurements")))
             End If
+            Me.AddViewTables(ds)
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -128,9 +130,9 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property CourseTypes() As CourseTypesDataTable
+    Public ReadOnly Property Courses() As CoursesDataTable
         Get
-            Return Me.tableCourseTypes
+            Return Me.tableCourses
         End Get
     End Property
     
@@ -234,7 +236,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As RecipeHolderDatabaseDataSet1 = CType(MyBase.Clone,RecipeHolderDatabaseDataSet1)
+        Dim cln As RecipeHolderDatabaseDataSet = CType(MyBase.Clone,RecipeHolderDatabaseDataSet)
         cln.InitVars
         cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
@@ -259,8 +261,8 @@ Partial Public Class RecipeHolderDatabaseDataSet1
             If (Not (ds.Tables("Accounts")) Is Nothing) Then
                 MyBase.Tables.Add(New AccountsDataTable(ds.Tables("Accounts")))
             End If
-            If (Not (ds.Tables("CourseTypes")) Is Nothing) Then
-                MyBase.Tables.Add(New CourseTypesDataTable(ds.Tables("CourseTypes")))
+            If (Not (ds.Tables("Courses")) Is Nothing) Then
+                MyBase.Tables.Add(New CoursesDataTable(ds.Tables("Courses")))
             End If
             If (Not (ds.Tables("CuisineTypes")) Is Nothing) Then
                 MyBase.Tables.Add(New CuisineTypesDataTable(ds.Tables("CuisineTypes")))
@@ -283,6 +285,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
             If (Not (ds.Tables("UnitMeasurements")) Is Nothing) Then
                 MyBase.Tables.Add(New UnitMeasurementsDataTable(ds.Tables("UnitMeasurements")))
             End If
+            Me.AddViewTables(ds)
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -318,10 +321,10 @@ Partial Public Class RecipeHolderDatabaseDataSet1
                 Me.tableAccounts.InitVars
             End If
         End If
-        Me.tableCourseTypes = CType(MyBase.Tables("CourseTypes"),CourseTypesDataTable)
+        Me.tableCourses = CType(MyBase.Tables("Courses"),CoursesDataTable)
         If (initTable = true) Then
-            If (Not (Me.tableCourseTypes) Is Nothing) Then
-                Me.tableCourseTypes.InitVars
+            If (Not (Me.tableCourses) Is Nothing) Then
+                Me.tableCourses.InitVars
             End If
         End If
         Me.tableCuisineTypes = CType(MyBase.Tables("CuisineTypes"),CuisineTypesDataTable)
@@ -366,27 +369,28 @@ Partial Public Class RecipeHolderDatabaseDataSet1
                 Me.tableUnitMeasurements.InitVars
             End If
         End If
+        Me.InitViewVars(initTable)
         Me.relationFK_Ingredients_FoodTypes = Me.Relations("FK_Ingredients_FoodTypes")
         Me.relationFK_NutritionDetails_Recipes = Me.Relations("FK_NutritionDetails_Recipes")
         Me.relationFK_RecipeIngredient_Ingredients = Me.Relations("FK_RecipeIngredient_Ingredients")
         Me.relationFK_RecipeIngredient_Recipes = Me.Relations("FK_RecipeIngredient_Recipes")
         Me.relationFK_RecipeIngredient_UnitMeasurements = Me.Relations("FK_RecipeIngredient_UnitMeasurements")
         Me.relationFK_Recipes_Accounts = Me.Relations("FK_Recipes_Accounts")
-        Me.relationFK_Recipes_CourseTypes = Me.Relations("FK_Recipes_CourseTypes")
+        Me.relationFK_Recipes_Courses = Me.Relations("FK_Recipes_Courses")
         Me.relationFK_Recipes_CuisineTypes = Me.Relations("FK_Recipes_CuisineTypes")
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
-        Me.DataSetName = "RecipeHolderDatabaseDataSet1"
+        Me.DataSetName = "RecipeHolderDatabaseDataSet"
         Me.Prefix = ""
-        Me.Namespace = "http://tempuri.org/RecipeHolderDatabaseDataSet1.xsd"
+        Me.Namespace = "http://tempuri.org/RecipeHolderDatabaseDataSet.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableAccounts = New AccountsDataTable()
         MyBase.Tables.Add(Me.tableAccounts)
-        Me.tableCourseTypes = New CourseTypesDataTable()
-        MyBase.Tables.Add(Me.tableCourseTypes)
+        Me.tableCourses = New CoursesDataTable()
+        MyBase.Tables.Add(Me.tableCourses)
         Me.tableCuisineTypes = New CuisineTypesDataTable()
         MyBase.Tables.Add(Me.tableCuisineTypes)
         Me.tableFoodTypes = New FoodTypesDataTable()
@@ -401,6 +405,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         MyBase.Tables.Add(Me.tableRecipes)
         Me.tableUnitMeasurements = New UnitMeasurementsDataTable()
         MyBase.Tables.Add(Me.tableUnitMeasurements)
+        Me.InitViewTables
         Me.relationFK_Ingredients_FoodTypes = New Global.System.Data.DataRelation("FK_Ingredients_FoodTypes", New Global.System.Data.DataColumn() {Me.tableFoodTypes.FoodTypeIDColumn}, New Global.System.Data.DataColumn() {Me.tableIngredients.FoodTypeIDColumn}, false)
         Me.Relations.Add(Me.relationFK_Ingredients_FoodTypes)
         Me.relationFK_NutritionDetails_Recipes = New Global.System.Data.DataRelation("FK_NutritionDetails_Recipes", New Global.System.Data.DataColumn() {Me.tableRecipes.RecipeIDColumn}, New Global.System.Data.DataColumn() {Me.tableNutritionDetails.RecipeIDColumn}, false)
@@ -413,8 +418,8 @@ Partial Public Class RecipeHolderDatabaseDataSet1
         Me.Relations.Add(Me.relationFK_RecipeIngredient_UnitMeasurements)
         Me.relationFK_Recipes_Accounts = New Global.System.Data.DataRelation("FK_Recipes_Accounts", New Global.System.Data.DataColumn() {Me.tableAccounts.AccountIDColumn}, New Global.System.Data.DataColumn() {Me.tableRecipes.AccountIdColumn}, false)
         Me.Relations.Add(Me.relationFK_Recipes_Accounts)
-        Me.relationFK_Recipes_CourseTypes = New Global.System.Data.DataRelation("FK_Recipes_CourseTypes", New Global.System.Data.DataColumn() {Me.tableCourseTypes.CourseTypeIDColumn}, New Global.System.Data.DataColumn() {Me.tableRecipes.CourseTypeIDColumn}, false)
-        Me.Relations.Add(Me.relationFK_Recipes_CourseTypes)
+        Me.relationFK_Recipes_Courses = New Global.System.Data.DataRelation("FK_Recipes_Courses", New Global.System.Data.DataColumn() {Me.tableCourses.CourseTypeIDColumn}, New Global.System.Data.DataColumn() {Me.tableRecipes.CourseTypeIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Recipes_Courses)
         Me.relationFK_Recipes_CuisineTypes = New Global.System.Data.DataRelation("FK_Recipes_CuisineTypes", New Global.System.Data.DataColumn() {Me.tableCuisineTypes.CuisineTypeIDColumn}, New Global.System.Data.DataColumn() {Me.tableRecipes.CuisineTypeIDColumn}, false)
         Me.Relations.Add(Me.relationFK_Recipes_CuisineTypes)
     End Sub
@@ -425,7 +430,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializeCourseTypes() As Boolean
+    Private Function ShouldSerializeCourses() As Boolean
         Return false
     End Function
     
@@ -473,7 +478,7 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-        Dim ds As RecipeHolderDatabaseDataSet1 = New RecipeHolderDatabaseDataSet1()
+        Dim ds As RecipeHolderDatabaseDataSet = New RecipeHolderDatabaseDataSet()
         Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
         Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
         Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
@@ -611,3 +616,4 @@ Partial Public Class RecipeHolderDatabaseDataSet1
     End Class
     
 End Class
+End Namespace
