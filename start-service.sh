@@ -5,6 +5,8 @@
 set -eu
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# made-up credentials for the Integrated Security token that the SQL Server stand-in accepts
+export NTLM_USER_FILE="$PWD/stubs/ntlm-user.txt"
 url=http://localhost:8733/RecipeHolderService/UserServices/
 if ! curl -s -o /dev/null "$url"; then
   [ -f RecipeHolderService/bin/Debug/RecipeHolderService.exe ] || dotnet build RecipeHolderService -nologo -v q

@@ -5,6 +5,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# made-up credentials for the Integrated Security token that the SQL Server stand-in accepts
+export NTLM_USER_FILE="$PWD/stubs/ntlm-user.txt"
 
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! dpkg -s gss-ntlmssp >/dev/null 2>&1 \
    || ! command -v pg_ctlcluster >/dev/null; then

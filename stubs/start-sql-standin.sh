@@ -3,12 +3,14 @@
 # hands the work to PostgreSQL. Makes and starts a PostgreSQL cluster on 127.0.0.1:5433 (trust auth)
 # if needed, then starts the stand-in under mono (TCP 1433 and SSRP on UDP 1434, loopback only).
 # Running it again is harmless: whatever already runs is left alone.
+# Clients using Integrated Security (Mono's SqlClient builds an NTLM token through gss-ntlmssp) need
+# made-up credentials: export NTLM_USER_FILE=<repo>/stubs/ntlm-user.txt in their environment.
 set -euo pipefail
 here="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
 pgbin=/usr/lib/postgresql/15/bin
 pgdata=/var/lib/postgresql/recipeholder-standin
 pglog=/var/lib/postgresql/recipeholder-standin.log
-exe="$here/SqlServerStandIn/bin/Release/SqlServerStandIn.exe"
+proj="$here/SqlServerStandIn"
 log=/tmp/sql-standin.log
 
 # Integrated Security in Mono's SqlClient needs the NTLM GSSAPI mechanism; mono runs the stand-in.
@@ -27,8 +29,13 @@ if ! runuser -u postgres -- "$pgbin/pg_ctl" -D "$pgdata" status >/dev/null 2>&1;
     -o "-p 5433 -c listen_addresses=127.0.0.1 -c unix_socket_directories=/tmp" start >/dev/null
 fi
 
-if [ ! -f "$exe" ]; then
-  dotnet build "$here/SqlServerStandIn/SqlServerStandIn.vbproj" -c Release >/dev/null
+exe=""
+for candidate in "$proj/bin/Debug/SqlServerStandIn.exe" "$proj/bin/Release/SqlServerStandIn.exe"; do
+  [ -f "$candidate" ] && { exe="$candidate"; break; }
+done
+if [ -z "$exe" ]; then
+  dotnet build "$proj/SqlServerStandIn.vbproj" -nologo -v q >/dev/null
+  exe="$proj/bin/Debug/SqlServerStandIn.exe"
 fi
 
 port_open() { (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; }

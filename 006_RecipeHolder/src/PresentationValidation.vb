@@ -265,7 +265,7 @@ Public Class PresentationValidation
         ''' <returns>Boolean value
         '''   True - Value is valid
         '''   False - Value is invalid</returns>
-        Public Function validateRecipeData(ByVal fieldName As FieldNames, ByVal valueToCheck As String, ByVal isRequired As Boolean) As Boolean
+        Public Function validateRecipeData(ByVal fieldName As FieldNames, ByVal valueToCheck As String, Optional ByVal isRequired As Boolean = True) As Boolean
             ' TryParse needs this as its output slot. The range checks below convert the string
             ' again rather than reading this value.
             Dim tempIntCheck As Integer = 0

@@ -95,6 +95,8 @@ Public Class frmAddIngredientTypes
             newIngredientsFoodTypesRow.IngredientName = txtIngredientName.Text
             Me.RecipeHolderDatabaseDataSet.ViewIngredientsFoodTypes.AddViewIngredientsFoodTypesRow(newIngredientsFoodTypesRow)
             ingredientChange = True
+            ' Allow user to press update
+            btnIngredientUpdate.Enabled = True
         Catch ex As Exception
             ' Any failure while building either row is shown to the user. A row already added
             ' before the failure stays in its table.

@@ -368,8 +368,8 @@ Public Class frmAddRecipe
                     .CourseTypeID = CInt(cbCourseType.SelectedValue)
                     .CuisineTypeID = CInt(cbCuisineStyle.SelectedValue)
 
-                    ' *** Adding temporaty accountID
-                    .AccountId = 18
+                    ' *** Adding the signed-in account's id
+                    .AccountId = modGlobals.CurrentAccountID
                 End With
 
                 ' *** Adding Row into DataTable

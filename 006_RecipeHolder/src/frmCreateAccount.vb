@@ -41,6 +41,9 @@ Public Class frmCreateAccount
         Try
             Dim accountid As Integer
 
+            ' Every field is checked again here, so one valid field can't clear another's error.
+            errors = False
+            Me.ValidateChildren()
             If errors = False Then 'no errors, i.e. all fields are filled out correctly
                 accountid = recipeService.saveAccount(txtFirstName.Text, txtLastName.Text, txtUserName.Text, txtPassword.Text, txtEMail.Text, cbProtect.Checked)
 
@@ -88,7 +91,6 @@ Public Class frmCreateAccount
             errors = True
         Else
             ErrorProvider1.SetError(txtFirstName, "")
-            errors = False
         End If
     End Sub
 
@@ -98,7 +100,6 @@ Public Class frmCreateAccount
             errors = True
         Else
             ErrorProvider1.SetError(txtLastName, "")
-            errors = False
         End If
     End Sub
 
@@ -110,7 +111,6 @@ Public Class frmCreateAccount
                 errors = True
             Else
                 ErrorProvider1.SetError(txtUserName, "")
-                errors = False
             End If
         End If
     End Sub
@@ -123,7 +123,6 @@ Public Class frmCreateAccount
                 errors = True
             Else
                 ErrorProvider1.SetError(txtPassword, "")
-                errors = False
             End If
         End If
     End Sub

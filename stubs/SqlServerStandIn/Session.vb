@@ -28,6 +28,8 @@
 '   PostgreSQL's message text; the connection stays usable.
 ' - Transaction manager requests (SqlConnection.BeginTransaction, TransactionScope) map to
 '   BEGIN/COMMIT/ROLLBACK on the connection's PostgreSQL session. Distributed transactions are not served.
+'   (Mono 6.8's own System.Transactions then throws at TransactionScope.Dispose, after the commit or
+'   rollback has been done here: a client-side matter.)
 
 Public Class Session
     Private Const TokDone = TdsOut.TokDone, TokDoneInProc = TdsOut.TokDoneInProc, TokDoneProc = TdsOut.TokDoneProc
@@ -254,16 +256,39 @@ Public Class Session
         r.SkipAllHeaders()
         Dim sql = r.UStr((payload.Length - r.Pos) \ 2)
         Program.LogSql("#" & id & " batch: " & sql)
-        Dim mark = o.Ms.Length
         Try
             sql = TakeUse(sql, o)
-            mark = o.Ms.Length
-            Dim affected As Long = -1
-            If sql.Trim().Trim(";"c).Trim() <> "" Then affected = RunSql(o, Translate(sql), Nothing, TokDone)
-            If affected >= 0 Then o.Done(TokDone, TdsOut.DoneCount, TdsOut.CmdUpdate, affected) Else o.Done(TokDone, 0, 0, 0)
         Catch ex As Exception
-            Fail(o, mark, ex, TokDone)
+            Fail(o, o.Ms.Length, ex, TokDone)
+            Return
         End Try
+        Execute(o, TokDone,
+            Sub()
+                Dim affected As Long = -1
+                If sql.Trim().Trim(";"c).Trim() <> "" Then affected = RunSql(o, Translate(sql), Nothing, TokDone)
+                If affected >= 0 Then o.Done(TokDone, TdsOut.DoneCount, TdsOut.CmdUpdate, affected) Else o.Done(TokDone, 0, 0, 0)
+            End Sub)
+    End Sub
+
+    ''' <summary>Does the work of one request; on an error sends it instead. When the PostgreSQL session
+    ''' was lost outside a transaction (e.g. its database was dropped and made anew), tries once more on a
+    ''' new one.</summary>
+    Private Sub Execute(o As TdsOut, doneToken As Byte, work As Action)
+        Dim mark = o.Ms.Length
+        For attempt = 1 To 2
+            Try
+                work()
+                Return
+            Catch ex As Exception When attempt = 1 AndAlso tx Is Nothing AndAlso pg IsNot Nothing AndAlso
+                                       (pg.FullState And (ConnectionState.Broken Or ConnectionState.Open)) <> ConnectionState.Open
+                Program.Log("#" & id & " PostgreSQL session lost (" & ErrorText(ex) & "), trying again")
+                o.Ms.SetLength(mark)
+                ClosePg()
+            Catch ex As Exception
+                Fail(o, mark, ex, doneToken)
+                Return
+            End Try
+        Next
     End Sub
 
     ''' <summary>Runs SQL on PostgreSQL, sends its result sets; returns the rows that INSERT/UPDATE/DELETE
@@ -321,7 +346,6 @@ Public Class Session
         End If
         r.U16() ' option flags
         Dim params As New List(Of RpcParam)
-        Dim mark = o.Ms.Length
         Try
             ' One RPC per request (batched RPCs are not served).
             Do While Not r.AtEnd
@@ -330,21 +354,23 @@ Public Class Session
                 p.Value = r.ReadValue(p.Type)
                 params.Add(p)
             Loop
-            Program.LogSql("#" & id & " rpc " & name & "(" & String.Join(", ", params.Select(Function(p) p.Name & "=" & Convert.ToString(p.Value))) & ")")
-            If name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
-                Dim sql = TakeUse(Convert.ToString(params(0).Value), o)
-                mark = o.Ms.Length
-                Dim pgParams = params.Skip(2).Select(Function(p) New NpgsqlParameter(p.Key, p.Type.PgType()) With {.Value = p.Value})
-                Dim affected = RunSql(o, Translate(sql), pgParams.ToList(), TokDoneInProc)
-                If affected >= 0 Then o.Done(TokDoneInProc, TdsOut.DoneMore Or TdsOut.DoneCount, TdsOut.CmdUpdate, affected)
-                o.ReturnStatus(0)
-            Else
-                CallProcedure(o, name, params)
-            End If
-            o.Done(TokDoneProc, 0, 0, 0)
         Catch ex As Exception
-            Fail(o, mark, ex, TokDoneProc)
+            Fail(o, o.Ms.Length, ex, TokDoneProc)
+            Return
         End Try
+        Program.LogSql("#" & id & " rpc " & name & "(" & String.Join(", ", params.Select(Function(p) p.Name & "=" & Convert.ToString(p.Value))) & ")")
+        Execute(o, TokDoneProc,
+            Sub()
+                If name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
+                    Dim pgParams = params.Skip(2).Select(Function(p) New NpgsqlParameter(p.Key, p.Type.PgType()) With {.Value = p.Value})
+                    Dim affected = RunSql(o, Translate(Convert.ToString(params(0).Value)), pgParams.ToList(), TokDoneInProc)
+                    If affected >= 0 Then o.Done(TokDoneInProc, TdsOut.DoneMore Or TdsOut.DoneCount, TdsOut.CmdUpdate, affected)
+                    o.ReturnStatus(0)
+                Else
+                    CallProcedure(o, name, params)
+                End If
+                o.Done(TokDoneProc, 0, 0, 0)
+            End Sub)
     End Sub
 
     Private Shared Function Quote(name As String) As String

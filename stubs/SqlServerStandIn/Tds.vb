@@ -296,7 +296,7 @@ Public Class TdsOut
         U8(&H79) : I32(v)
     End Sub
 
-    Public Sub TypeInfo(ti As TypeInfo)
+    Public Sub WriteTypeInfo(ti As TypeInfo)
         U8(ti.Type)
         If ti.IsUShortLen Then
             U16(ti.MaxLen)
@@ -312,7 +312,7 @@ Public Class TdsOut
         U8(&H81) : U16(names.Count)
         For i = 0 To names.Count - 1
             I32(0) : U16(&H9) ' user type; flags: nullable, updateable unknown
-            TypeInfo(types(i))
+            WriteTypeInfo(types(i))
             BVarChar(names(i))
         Next
     End Sub
@@ -326,7 +326,7 @@ Public Class TdsOut
 
     Public Sub ReturnValue(ordinal As Integer, name As String, ti As TypeInfo, v As Object)
         U8(&HAC) : U16(ordinal) : BVarChar(name) : U8(1) : I32(0) : U16(&H9)
-        TypeInfo(ti)
+        WriteTypeInfo(ti)
         Value(ti, v)
     End Sub
 

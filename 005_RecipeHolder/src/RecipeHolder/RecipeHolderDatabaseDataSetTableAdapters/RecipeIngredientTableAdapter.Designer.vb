@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace RecipeHolder.RecipeHolderDatabaseDataSetTableAdapters
+Namespace DataAccess.RecipeHolderDatabaseDataSetTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
