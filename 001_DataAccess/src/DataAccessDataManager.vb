@@ -62,7 +62,7 @@ Public Class DataAccessDataManager
             If EntitiesValidation.validUser(userName, password) Then
                 outputPassword = New SqlParameter("@password", SqlDbType.VarBinary)
                 outputPassword.Direction = Data.ParameterDirection.Output
-                outputPassword.Size = 32
+                outputPassword.Size = -1
 
                 dbUpdateCommand.CommandType = CommandType.StoredProcedure
                 dbUpdateCommand.CommandText = "dbo.VerifyUser"
@@ -140,6 +140,10 @@ Public Class DataAccessDataManager
                 ' With no pending changes, or with row errors, nothing is written and the function
                 ' returns False. Complete still runs on the empty scope.
                 If (recipes.HasChanges() AndAlso Not (recipes.HasErrors)) Then
+                    ' The DataSet's relations carry no constraints. These cascade the ids that
+                    ' InsertRecipe hands back to the nutrition and ingredient rows of each new recipe.
+                    recipes.NutritionDetails.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.NutritionDetails.RecipeIDColumn))
+                    recipes.RecipeIngredient.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.RecipeIngredient.RecipeIDColumn))
                     dbTableManager.RecipesTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.RecipesTableAdapter
                     dbTableManager.BackupDataSetBeforeUpdate = True
 

@@ -8,6 +8,15 @@ Imports System.Data.SqlClient
     'Required by the Component Designer
     Private components As System.ComponentModel.IContainer
 
+    ' Set when installutil /u starts. Mono's installutil then calls Install, not Uninstall, and
+    ' passes no saved state, so Install does the uninstall itself.
+    Private uninstalling As Boolean
+
+    Protected Overrides Sub OnBeforeUninstall(ByVal savedState As System.Collections.IDictionary)
+        MyBase.OnBeforeUninstall(savedState)
+        uninstalling = True
+    End Sub
+
     Public Sub New()
         'This call is required by the Component Designer.
         InitializeComponent()
@@ -71,6 +80,10 @@ Imports System.Data.SqlClient
             ' it. Both drop the database only when this key is present, so a failure before this
             ' line leaves them nothing to drop.
             stateSaver("installDatabaseConnection") = String.Format("Persist Security Info=False;Integrated Security=SSPI;Initial Catalog=master;Data Source={0}", SQlServerInstance)
+            If uninstalling Then
+                Uninstall(stateSaver)
+                Return
+            End If
             ' Create the Database and populate database tablese through the table stored procecude from resource.
             ExecuteSql(My.Resources.ResourceFiles.DbScriptCreate.Replace("GO", ""), CStr(stateSaver("installDatabaseConnection")))
             ' This runs after the create script, on a new connection whose catalog is master. The
