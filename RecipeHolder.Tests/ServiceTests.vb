@@ -60,10 +60,11 @@ Public Class ServiceTests
         Dim name = Unique("Herb")
         Dim foodTypeId = service.retrieveFoodTypes()(1).FoodTypeID
         Assert.IsFalse(service.checkIngredientExist(name))
-        Assert.AreEqual(1, service.insertIngredient(name, foodTypeId))
+        Dim ingredientId = service.insertIngredient(name, foodTypeId)
+        Assert.Greater(ingredientId, 0)
         Assert.IsTrue(service.checkIngredientExist(name))
-        Assert.IsTrue(service.retrieveIngredients().Any(Function(i) i.Name = name))
-        Dim view = service.viewIngredientsFoodTypes().First(Function(v) v.IngredientName = name)
+        Assert.IsTrue(service.retrieveIngredients().Any(Function(i) i.IngredientID = ingredientId AndAlso i.Name = name))
+        Dim view = service.viewIngredientsFoodTypes().First(Function(v) v.IngredientID = ingredientId)
         Assert.AreEqual(foodTypeId, view.FoodTypeID)
 
         Dim data As New RecipeHolderDatabaseDataSet

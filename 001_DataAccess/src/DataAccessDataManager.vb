@@ -134,6 +134,10 @@ Public Class DataAccessDataManager
         Dim dbTableManager As New RecipeHolderDatabaseDataSetTableAdapters.TableAdapterManager
 
         Try
+            ' One connection serves the three adapters, opened inside the scope and still open when
+            ' the scope ends: Mono's TransactionScope throws at Dispose when an enlisted connection
+            ' has already been closed.
+            Using recipeConnection As New SqlConnection(recipeDatabaseConnection)
             'Creates a new Transaction scope.
             Using recipeTransaction As Transactions.TransactionScope = New TransactionScope
 
@@ -144,7 +148,9 @@ Public Class DataAccessDataManager
                     ' InsertRecipe hands back to the nutrition and ingredient rows of each new recipe.
                     recipes.NutritionDetails.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.NutritionDetails.RecipeIDColumn))
                     recipes.RecipeIngredient.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.RecipeIngredient.RecipeIDColumn))
+                    recipeConnection.Open()
                     dbTableManager.RecipesTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.RecipesTableAdapter
+                    dbTableManager.RecipesTableAdapter.Connection = recipeConnection
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
 
@@ -154,12 +160,14 @@ Public Class DataAccessDataManager
 
 
                     dbTableManager.NutritionDetailsTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.NutritionDetailsTableAdapter
+                    dbTableManager.NutritionDetailsTableAdapter.Connection = recipeConnection
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
 
                     updateSuccessless = dbTableManager.NutritionDetailsTableAdapter.Update(recipes) > 0
 
                     dbTableManager.RecipeIngredientTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.RecipeIngredientTableAdapter
+                    dbTableManager.RecipeIngredientTableAdapter.Connection = recipeConnection
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
                     updateSuccessless = dbTableManager.RecipeIngredientTableAdapter.Update(recipes) > 0
@@ -168,6 +176,7 @@ Public Class DataAccessDataManager
                 End If
 
                 recipeTransaction.Complete()
+            End Using
             End Using
 
         Catch ex As System.Transactions.TransactionAbortedException
@@ -945,8 +954,8 @@ Public Class DataAccessDataManager
         Try
             'No need to check for exists beforehand - done in store procedure
             RowsAffected = IngredientsTableAdapter.Insert(ingredientName, foodTypeId)
-            ' Returns the affected row count reported by the adapter, not the id of the new
-            ' ingredient.
+            ' Returns the id of the new ingredient (the adapter's Insert gives it back), 0 when
+            ' the name was already there; callers add it to the recipe's ingredient rows.
             Return RowsAffected
         Catch ex As InvalidOperationException
             Throw ex
