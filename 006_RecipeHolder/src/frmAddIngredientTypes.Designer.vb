@@ -164,7 +164,6 @@ Partial Class frmAddIngredientTypes
         '
         Me.FoodTypesBindingSource.DataMember = "FoodTypes"
         Me.FoodTypesBindingSource.DataSource = Me.RecipeHolderDatabaseDataSet
-        Me.FoodTypesBindingSource.Sort = "Name"
         '
         'RecipeHolderDatabaseDataSet
         '
@@ -220,7 +219,6 @@ Partial Class frmAddIngredientTypes
         '
         Me.ViewIngredientsFoodTypesBindingSource.DataMember = "ViewIngredientsFoodTypes"
         Me.ViewIngredientsFoodTypesBindingSource.DataSource = Me.RecipeHolderDatabaseDataSet
-        Me.ViewIngredientsFoodTypesBindingSource.Sort = "IngredientName"
         '
         'txtIngredientName
         '
@@ -382,7 +380,6 @@ Partial Class frmAddIngredientTypes
         '
         Me.CourseTypeBindingSource.DataMember = "Courses"
         Me.CourseTypeBindingSource.DataSource = Me.RecipeHolderDatabaseDataSet
-        Me.CourseTypeBindingSource.Sort = "Name"
         '
         'txtCourseName
         '
@@ -474,7 +471,6 @@ Partial Class frmAddIngredientTypes
         '
         Me.UnitMeasurementBindingSource.DataMember = "UnitMeasurements"
         Me.UnitMeasurementBindingSource.DataSource = Me.RecipeHolderDatabaseDataSet
-        Me.UnitMeasurementBindingSource.Sort = "Name"
         '
         'txtUnitMeasurement
         '
@@ -550,7 +546,6 @@ Partial Class frmAddIngredientTypes
         '
         Me.CuisineTypeBindingSource.DataMember = "CuisineTypes"
         Me.CuisineTypeBindingSource.DataSource = Me.RecipeHolderDatabaseDataSet
-        Me.CuisineTypeBindingSource.Sort = "Name"
         '
         'txtCuisineType
         '
@@ -638,6 +633,12 @@ Partial Class frmAddIngredientTypes
         Me.gbAddCuisineType.PerformLayout()
         CType(Me.dgvCuisineType, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CuisineTypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sorted after EndInit: Mono's BindingSource has no list to sort before it.
+        Me.FoodTypesBindingSource.Sort = "Name"
+        Me.ViewIngredientsFoodTypesBindingSource.Sort = "IngredientName"
+        Me.CourseTypeBindingSource.Sort = "Name"
+        Me.UnitMeasurementBindingSource.Sort = "Name"
+        Me.CuisineTypeBindingSource.Sort = "Name"
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 

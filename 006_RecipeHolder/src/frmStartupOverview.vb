@@ -37,6 +37,10 @@ Public Class frmStartupOverview
         ' Raises the number of concurrent HTTP connections allowed per host for the service calls
         ' made by the child windows.
         System.Net.ServicePointManager.DefaultConnectionLimit = 200
+        ' Under Mono the web requests behind a service call complete through the thread's
+        ' SynchronizationContext; the window's thread waits in that call, so it is left without one.
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        System.Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
 
         mnuLogIn.Enabled = False
 
