@@ -40,15 +40,15 @@ Public Class ClientTests
     Private answer As DialogResult = DialogResult.Yes
 
     ''' <summary>
-    ''' Answers each modal message box, recording its text: OK, or the answer button where it has
-    ''' one.
+    ''' Answers each modal message box, recording its text: the answer button (found by its text,
+    ''' as Mono's Yes button has no DialogResult) where it has one, else it is closed.
     ''' </summary>
     Private Sub answerTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerTimer.Tick
         For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If box.GetType().Name = "MessageBoxForm" AndAlso box.Visible Then
                 Dim textField = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 messages.Add(If(textField Is Nothing, box.Text, CStr(textField.GetValue(box))))
-                Dim answerButton = AllControls(box).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
+                Dim answerButton = AllControls(box).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = answer.ToString())
                 If answerButton IsNot Nothing Then
                     answerButton.PerformClick()
                 Else
@@ -70,8 +70,9 @@ Public Class ClientTests
         Loop While watch.ElapsedMilliseconds < milliseconds
     End Sub
 
+    ' the window of that type opened last: it is the active one
     Private Function Child(Of T As Form)() As T
-        Return main.MdiChildren.OfType(Of T)().LastOrDefault()
+        Return If(TryCast(main.ActiveMdiChild, T), main.MdiChildren.OfType(Of T)().LastOrDefault())
     End Function
 
     Private Shared Function Unique(ByVal name As String) As String
@@ -165,7 +166,7 @@ Public Class ClientTests
         Assert.IsNull(Child(Of frmProfileOverview)())
     End Sub
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub ProfileLogInOfAProtectedProfileTakesItsPassword()
         Dim userName As String = Unique("chef")
         Dim accountId As Integer = service.saveAccount("Sam", "Tester", userName, "secret", "sam@example.com", True)
@@ -187,7 +188,7 @@ Public Class ClientTests
         AssertSignedIn(accountId)
     End Sub
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub LogInWindowSignsInByUserNameAndPassword()
         Dim userName As String = Unique("baker")
         Dim accountId As Integer = service.saveAccount("Lee", "Tester", userName, "flour", "lee@example.com", True)
@@ -279,7 +280,7 @@ Public Class ClientTests
         Assert.IsFalse(splash.Visible)
     End Sub
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub SearchRecipeShowsAndSearchesTheAccountsRecipes()
         Dim accountId As Integer = SignInNewProfile(Unique("Ida"))
         Dim recipeName As String = Unique("Stew")
@@ -350,7 +351,7 @@ Public Class ClientTests
         Return data
     End Function
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub NewRecipeIsSavedWithItsIngredientsAndNutritionAndFound()
         Dim accountId As Integer = SignInNewProfile(Unique("Eve"))
         Dim recipeName As String = Unique("Tart")
@@ -398,10 +399,10 @@ Public Class ClientTests
         Dim search = Child(Of frmRecipeOverview)()
         search.txtIngredientName.Text = newIngredient
         Assert.AreEqual(New String() {recipeName}, Searched(search))
-        Assert.AreEqual(1, search.dgvIngredients.RowCount)
+        Assert.AreEqual(2, search.dgvIngredients.RowCount, "the found recipe with both its ingredients")
     End Sub
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub NewRecipeRefusesADecimalOrTextAmount()
         SignInNewProfile(Unique("Ray"))
         Dim addRecipe = OpenNewRecipe()
@@ -420,7 +421,7 @@ Public Class ClientTests
         Assert.AreEqual(1, addRecipe.dgvIngredients.RowCount)
     End Sub
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub NewRecipeSavesNothingWhenInvalidOrWithoutIngredients()
         Dim accountId As Integer = SignInNewProfile(Unique("Zoe"))
         Dim addRecipe = OpenNewRecipe()
@@ -478,7 +479,7 @@ Public Class ClientTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(column).Value)).ToList()
     End Function
 
-    <Test, Ignore("Still fails against the running service; an open issue")>
+    <Test>
     Public Sub NewIngredientTypesAddsAndKeepsEachList()
         SignInNewProfile(Unique("Ned"))
         Dim types = OpenIngredientTypes()
@@ -502,6 +503,7 @@ Public Class ClientTests
         types.btnUnitMeasurementAdd.PerformClick()
         types.btnUnitMeasurementUpdate.PerformClick()
         types.txtIngredientName.Text = ingredient
+        types.cboFoodType.SelectedValue = service.retrieveFoodTypes()(0).FoodTypeID
         types.btnIngredientAdd.PerformClick()
         Assert.IsTrue(types.btnIngredientUpdate.Enabled)
         types.btnIngredientUpdate.PerformClick()

@@ -174,7 +174,11 @@ Partial Public Class RecipeHolderDatabaseDataSet
             Me.columnFoodTypeName = New Global.System.Data.DataColumn("FoodTypeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFoodTypeName)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIngredientID}, true))
+            Me.columnIngredientID.AutoIncrement = true
+            Me.columnIngredientID.AutoIncrementSeed = -1
+            Me.columnIngredientID.AutoIncrementStep = -1
             Me.columnIngredientID.AllowDBNull = false
+            Me.columnIngredientID.ReadOnly = true
             Me.columnIngredientID.Unique = true
         End Sub
 

@@ -150,7 +150,6 @@ Partial Class frmAddIngredientTypes
         '
         'cboFoodType
         '
-        Me.cboFoodType.DataSource = Me.FoodTypesBindingSource
         Me.cboFoodType.DisplayMember = "Name"
         Me.cboFoodType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboFoodType.FormattingEnabled = True
@@ -639,6 +638,7 @@ Partial Class frmAddIngredientTypes
         Me.CourseTypeBindingSource.Sort = "Name"
         Me.UnitMeasurementBindingSource.Sort = "Name"
         Me.CuisineTypeBindingSource.Sort = "Name"
+        Me.cboFoodType.DataSource = Me.FoodTypesBindingSource
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 

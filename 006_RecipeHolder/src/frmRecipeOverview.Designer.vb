@@ -193,7 +193,6 @@ Partial Class frmRecipeOverview
         '
         Me.dgvRecipes.AllowUserToAddRows = False
         Me.dgvRecipes.AllowUserToDeleteRows = False
-        Me.dgvRecipes.DataSource = Me.bsRecipes
         Me.dgvRecipes.Location = New System.Drawing.Point(20, 70)
         Me.dgvRecipes.MultiSelect = False
         Me.dgvRecipes.Name = "dgvRecipes"
@@ -206,7 +205,6 @@ Partial Class frmRecipeOverview
         '
         Me.dgvIngredients.AllowUserToAddRows = False
         Me.dgvIngredients.AllowUserToDeleteRows = False
-        Me.dgvIngredients.DataSource = Me.bsIngredients
         Me.dgvIngredients.Location = New System.Drawing.Point(20, 422)
         Me.dgvIngredients.MultiSelect = False
         Me.dgvIngredients.Name = "dgvIngredients"
@@ -219,7 +217,6 @@ Partial Class frmRecipeOverview
         '
         Me.dgvNutrition.AllowUserToAddRows = False
         Me.dgvNutrition.AllowUserToDeleteRows = False
-        Me.dgvNutrition.DataSource = Me.bsNutrition
         Me.dgvNutrition.Location = New System.Drawing.Point(460, 422)
         Me.dgvNutrition.MultiSelect = False
         Me.dgvNutrition.Name = "dgvNutrition"

@@ -33,6 +33,11 @@ Public Class frmRecipeOverview
 
             loadAccountRecipes()
             bsRecipes.DataSource = recipeData.RetrieveRecipeTable
+            ' bound once the sources hold their tables: Mono's grid makes no columns for a source
+            ' that gets its list later
+            dgvRecipes.DataSource = bsRecipes
+            dgvIngredients.DataSource = bsIngredients
+            dgvNutrition.DataSource = bsNutrition
 
         Catch ex As ServiceModel.FaultException
             MessageBox.Show(ex.Message)
