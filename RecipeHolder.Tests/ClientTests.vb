@@ -164,6 +164,8 @@ Public Class ClientTests
         Dim accountId As Integer = SignInNewProfile(Unique("Pat"))
         AssertSignedIn(accountId)
         Assert.IsNull(Child(Of frmProfileOverview)())
+        Dim search = Child(Of frmRecipeOverview)()
+        Assert.AreEqual(0, search.dgvRecipes.RowCount + search.dgvIngredients.RowCount + search.dgvNutrition.RowCount, "no recipes, and no other account's details")
     End Sub
 
     <Test>

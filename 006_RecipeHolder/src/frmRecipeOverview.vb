@@ -38,6 +38,7 @@ Public Class frmRecipeOverview
             dgvRecipes.DataSource = bsRecipes
             dgvIngredients.DataSource = bsIngredients
             dgvNutrition.DataSource = bsNutrition
+            showRecipeDetails()
 
         Catch ex As ServiceModel.FaultException
             MessageBox.Show(ex.Message)
