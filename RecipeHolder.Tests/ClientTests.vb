@@ -379,6 +379,14 @@ Public Class ClientTests
         Assert.IsTrue(service.checkIngredientExist(newIngredient))
         Assert.IsTrue(addRecipe.cboIngredientName.Items.Cast(Of DataRowView)().Any(Function(r) CStr(r("Name")) = newIngredient))
         Assert.AreEqual(2, addRecipe.dgvIngredients.RowCount)
+        ' a photo, as Browse fills its path, is viewed
+        Dim photoPath As String = IO.Path.Combine(IO.Path.GetTempPath(), recipeName & ".png")
+        Using photo As New Drawing.Bitmap(40, 30)
+            photo.Save(photoPath, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        addRecipe.txtFilePathPhoto.Text = photoPath
+        addRecipe.btnView.PerformClick()
+        Assert.IsNotNull(addRecipe.pbRecipePhoto.Image)
 
         addRecipe.btnSave.PerformClick()
         Pump(500)
@@ -387,6 +395,7 @@ Public Class ClientTests
         Dim recipe = saved.RetrieveRecipeTable.Single(Function(r) r.Name = recipeName)
         Assert.AreEqual(accountId, recipe.AccountId)
         Assert.AreEqual(15, recipe.PreparationTime)
+        CollectionAssert.AreEqual(IO.File.ReadAllBytes(photoPath), recipe.Photo)
         Dim amounts = saved.RetrieveRecipeIngredientTable.Where(Function(r) r.RecipeID = recipe.RecipeID) _
             .ToDictionary(Function(r) r.IngredientName, Function(r) r.IngredientAmount)
         Assert.AreEqual(1.5D, amounts(listedIngredient))
