@@ -632,7 +632,7 @@ Partial Class frmAddIngredientTypes
         Me.gbAddCuisineType.PerformLayout()
         CType(Me.dgvCuisineType, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CuisineTypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        ' Sorted after EndInit: Mono's BindingSource has no list to sort before it.
+        ' Sorted and bound after EndInit: Mono's BindingSource has no list to sort or show before it.
         Me.FoodTypesBindingSource.Sort = "Name"
         Me.ViewIngredientsFoodTypesBindingSource.Sort = "IngredientName"
         Me.CourseTypeBindingSource.Sort = "Name"
