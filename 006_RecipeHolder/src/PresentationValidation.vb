@@ -412,9 +412,13 @@ Public Class PresentationValidation
                     Return False
                 End If
             ElseIf fieldName = fieldName.RecipeIngredientAmount Then
-                ' There is no TryParse step here. A value that does not convert to Decimal throws
-                ' InvalidCastException instead of returning False with a Type error.
-                If ((CType(valueToCheck, Decimal) >= 0 AndAlso CType(valueToCheck, Decimal) <= 5000000000.0)) Then
+                Dim tempDecimalCheck As Decimal = 0
+                ' A value that does not convert to Decimal returns False with a Type error.
+                If Not Decimal.TryParse(valueToCheck, tempDecimalCheck) Then
+                    ' create error here
+                    _errorType = ErrorTypes.Type
+                    Return False
+                ElseIf ((CType(valueToCheck, Decimal) >= 0 AndAlso CType(valueToCheck, Decimal) <= 5000000000.0)) Then
                     Return True
                 Else
                     ' create error here
