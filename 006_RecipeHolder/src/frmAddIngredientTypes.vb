@@ -138,12 +138,14 @@ Public Class frmAddIngredientTypes
 
         testIngredientsDataRow = RecipeHolderDatabaseDataSet.Ingredients.FindByIngredientID(CType(e.Row.Cells("colIngredientID").Value, Integer))
 
-        ' Only delete the row if it was not newly added
+        ' Mark an existing row as deleted; a newly added row is simply removed from the table
         If testIngredientsDataRow.RowState <> DataRowState.Added Then
             ' Delete the row.
             testIngredientsDataRow.Delete()
             btnIngredientUpdate.Enabled = True
             ingredientChange = True
+        Else
+            testIngredientsDataRow.Delete()
         End If
 
     End Sub
