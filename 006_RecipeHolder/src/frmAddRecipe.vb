@@ -269,9 +269,14 @@ Public Class frmAddRecipe
 
 
         Else
-            ' The ingredient id comes from the box's SelectedValue, not from the typed text. Save
-            ' parses this cell with CInt, so a row whose id cell is empty fails there with
-            ' InvalidCastException.
+            ' The typed text is matched to its entry in the list, and the ingredient id comes from
+            ' that entry's SelectedValue. A name that is not in the list adds no row.
+            Dim nameIndex As Integer = cboIngredientName.FindStringExact(cboIngredientName.Text)
+            If nameIndex < 0 Then
+                MessageBox.Show("The ingredient is not in the ingredient list.")
+                Exit Sub
+            End If
+            cboIngredientName.SelectedIndex = nameIndex
             Dim newRow = {cboIngredientName.Text, txtIngredientAmount.Text, cbUnitMeasurements.Text, cbIngredientType.Text, _
                           CStr(cboIngredientName.SelectedValue), CStr(cbUnitMeasurements.SelectedValue), CStr(cbIngredientType.SelectedValue)}
 
@@ -317,6 +322,7 @@ Public Class frmAddRecipe
             ' grid is empty. With no ingredient rows nothing is saved and no message is shown.
             If checkValidation = True And dgvIngredients.RowCount > 0 Then
 
+                recipeData.Clear()
                 Dim newRecipesDT As New RecipeHolderDatabaseDataSet.RecipesDataTable
                 Dim newRecipeRow As RecipeHolderDatabaseDataSet.RecipesRow = recipeData.Recipes.NewRecipesRow()
                 Dim newNutritionDetailsDT As New RecipeHolderDatabaseDataSet.NutritionDetailsDataTable
@@ -442,7 +448,7 @@ Public Class frmAddRecipe
 
         Catch xEx As DataException
             ' Each catch only shows the message. Rows already added to recipeData before the
-            ' failure stay in it.
+            ' failure stay in it until the next Save clears it.
             MessageBox.Show(xEx.Message)
         Catch sqlEx As SqlException
             MessageBox.Show(sqlEx.Message)
@@ -512,7 +518,7 @@ Public Class frmAddRecipe
         'This function accepts a string filepath to an image to be loaded, a picturebox to load it into, and a sizemode and proportionally 
         'resizes an image to fit inside a picturebox. Note that this version will also enlarge a picture or icon to fit an especially large picbox.
 
-        Dim imgLoad As Bitmap 'This will handle the initial loading of the image, used to find it's dimensions
+        Dim imgLoad As Bitmap = Nothing 'This will handle the initial loading of the image, used to find it's dimensions
         Dim imgThumb As Bitmap 'Thumbnail image, the important part of this sub. The new image is loaded onto this, resized
         Dim grThumb As Graphics 'Graphics handle, used to write the thumbnail image
 
@@ -522,7 +528,9 @@ Public Class frmAddRecipe
 
         Try
             ' The box is cleared first, so it stays empty if loading fails.
+            Dim oldImage As Image = picBox.Image
             picBox.Image = Nothing 'Clear any existing image in the box
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             picBox.SizeMode = pSizeMode
 
             If System.IO.File.Exists(imagePath) Then 'A little error handling
@@ -591,6 +599,8 @@ Public Class frmAddRecipe
             MsgBox(ex.ToString())
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If imgLoad IsNot Nothing Then imgLoad.Dispose()
         End Try
     End Sub
 
@@ -686,7 +696,7 @@ Public Class frmAddRecipe
         divisor = CDec(frac.Substring(frac.IndexOf("/") + 1))
 
         'Check for fraction error
-        If numerator > divisor Then
+        If numerator > divisor OrElse divisor = 0 Then
             ' An improper fraction such as "3/2", or a zero denominator such as "1/0", returns
             ' this text instead of a number. A caller that parses the result with CDec then throws
             ' InvalidCastException. "2/2" passes and gives 1.
