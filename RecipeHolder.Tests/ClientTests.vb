@@ -414,7 +414,7 @@ Public Class ClientTests
     End Sub
 
     <Test>
-    Public Sub NewRecipeRefusesADecimalOrTextAmount()
+    Public Sub NewRecipeRefusesBadAmountsAndUnlistedIngredients()
         SignInNewProfile(Unique("Ray"))
         Dim addRecipe = OpenNewRecipe()
         addRecipe.cboIngredientName.SelectedIndex = 0
@@ -424,7 +424,23 @@ Public Class ClientTests
             Pump(100)
             Assert.AreEqual("Must enter a numeric value or a fraction value, no decimals.", addRecipe.ErrorProviderAddRecipe.GetError(addRecipe.txtIngredientAmount), amount)
         Next
+        ' fractions that the expression takes but that are no proper fraction
+        For Each amount As String In New String() {"3/2", "0/0"}
+            addRecipe.txtIngredientAmount.Text = amount
+            addRecipe.btnAdd.PerformClick()
+            Pump(100)
+            Assert.AreEqual("Ingredient amount must be in fractional form or just numeric. Example 1/2", addRecipe.ErrorProviderAddRecipe.GetError(addRecipe.txtIngredientAmount), amount)
+        Next
+        ' a typed name that is not to be added to the database adds no row
+        answer = DialogResult.No
+        addRecipe.cboIngredientName.Text = Unique("Medlar")
+        addRecipe.txtIngredientAmount.Text = "3"
+        addRecipe.btnAdd.PerformClick()
+        Pump(300)
+        CollectionAssert.Contains(messages, "The ingredient is not in the ingredient list.")
         Assert.AreEqual(0, addRecipe.dgvIngredients.RowCount)
+        answer = DialogResult.Yes
+        addRecipe.cboIngredientName.SelectedIndex = 0
         addRecipe.txtIngredientAmount.Text = "3"
         addRecipe.btnAdd.PerformClick()
         Pump(300)
