@@ -128,7 +128,7 @@ Public Class DataAccessDataManager
 
     'Saves a recipe in the Database.
     Public Function saveRecipe(ByRef recipes As RecipeHolderDatabaseDataSet) As Boolean
-        Dim updateSuccessless As Boolean = False
+        Dim updateSuccess As Boolean = False
 
 
         Dim dbTableManager As New RecipeHolderDatabaseDataSetTableAdapters.TableAdapterManager
@@ -156,7 +156,7 @@ Public Class DataAccessDataManager
 
                     ' All three adapter updates run inside one TransactionScope. If any of them
                     ' throws, Complete is never reached and all three roll back together.
-                    updateSuccessless = dbTableManager.RecipesTableAdapter.Update(recipes) > 0
+                    updateSuccess = dbTableManager.RecipesTableAdapter.Update(recipes) > 0
 
 
                     dbTableManager.NutritionDetailsTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.NutritionDetailsTableAdapter
@@ -164,13 +164,13 @@ Public Class DataAccessDataManager
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
 
-                    updateSuccessless = dbTableManager.NutritionDetailsTableAdapter.Update(recipes) > 0
+                    updateSuccess = dbTableManager.NutritionDetailsTableAdapter.Update(recipes) > 0
 
                     dbTableManager.RecipeIngredientTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.RecipeIngredientTableAdapter
                     dbTableManager.RecipeIngredientTableAdapter.Connection = recipeConnection
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
-                    updateSuccessless = dbTableManager.RecipeIngredientTableAdapter.Update(recipes) > 0
+                    updateSuccess = dbTableManager.RecipeIngredientTableAdapter.Update(recipes) > 0
 
                 Else
                 End If
@@ -195,7 +195,7 @@ Public Class DataAccessDataManager
             End If
         End Try
 
-        Return updateSuccessless
+        Return updateSuccess
     End Function
 
 
