@@ -581,9 +581,7 @@ Public Class frmAddRecipe
                 End If
 
 
-                ' Disposing the loaded image releases the file lock. Only the thumbnail copy is
-                ' kept in the box.
-                imgLoad.Dispose()
+                ' Only the thumbnail copy is kept in the box.
                 picBox.Image = imgThumb 'The display image is set
             Else
                 'The file doesn't exist, so the box stays empty.
@@ -600,6 +598,7 @@ Public Class frmAddRecipe
         Catch ex As Exception
             MsgBox(ex.ToString())
         Finally
+            ' Disposing the loaded image releases the file lock, also when loading fails.
             If imgLoad IsNot Nothing Then imgLoad.Dispose()
         End Try
     End Sub
