@@ -411,6 +411,13 @@ Public Class ClientTests
         search.txtIngredientName.Text = newIngredient
         Assert.AreEqual(New String() {recipeName}, Searched(search))
         Assert.AreEqual(2, search.dgvIngredients.RowCount, "the found recipe with both its ingredients")
+
+        ' Save again in the same window: a second copy, with its own two ingredients
+        addRecipe.btnSave.PerformClick()
+        Pump(500)
+        saved = AccountRecipes(accountId)
+        Dim copy = saved.RetrieveRecipeTable.Single(Function(r) r.Name = recipeName AndAlso r.RecipeID <> recipe.RecipeID)
+        Assert.AreEqual(2, saved.RetrieveRecipeIngredientTable.Count(Function(r) r.RecipeID = copy.RecipeID))
     End Sub
 
     <Test>

@@ -100,6 +100,10 @@ Public Class DataAccessTests
         data.searchRecipes(searched, "", -1, -1, -1, -1, accountId)
         Assert.AreEqual(1, searched.Recipes.Count)
         Assert.AreEqual(2, searched.RecipeIngredient.Count)
+
+        ' a second save of the same DataSet, where only the recipe row changed
+        recipes.Recipes(0).Directions = "Bake longer."
+        Assert.IsTrue(data.saveRecipe(recipes))
     End Sub
 
     <Test>

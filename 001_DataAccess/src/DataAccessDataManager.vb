@@ -146,8 +146,9 @@ Public Class DataAccessDataManager
                 If (recipes.HasChanges() AndAlso Not (recipes.HasErrors)) Then
                     ' The DataSet's relations carry no constraints. These cascade the ids that
                     ' InsertRecipe hands back to the nutrition and ingredient rows of each new recipe.
-                    recipes.NutritionDetails.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.NutritionDetails.RecipeIDColumn))
-                    recipes.RecipeIngredient.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.RecipeIngredient.RecipeIDColumn))
+                    ' A DataSet saved before already holds them.
+                    If Not recipes.NutritionDetails.Constraints.OfType(Of ForeignKeyConstraint)().Any() Then recipes.NutritionDetails.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.NutritionDetails.RecipeIDColumn))
+                    If Not recipes.RecipeIngredient.Constraints.OfType(Of ForeignKeyConstraint)().Any() Then recipes.RecipeIngredient.Constraints.Add(New ForeignKeyConstraint(recipes.Recipes.RecipeIDColumn, recipes.RecipeIngredient.RecipeIDColumn))
                     recipeConnection.Open()
                     dbTableManager.RecipesTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.RecipesTableAdapter
                     dbTableManager.RecipesTableAdapter.Connection = recipeConnection
@@ -164,13 +165,13 @@ Public Class DataAccessDataManager
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
 
-                    updateSuccess = dbTableManager.NutritionDetailsTableAdapter.Update(recipes) > 0
+                    updateSuccess = dbTableManager.NutritionDetailsTableAdapter.Update(recipes) > 0 OrElse updateSuccess
 
                     dbTableManager.RecipeIngredientTableAdapter = New RecipeHolderDatabaseDataSetTableAdapters.RecipeIngredientTableAdapter
                     dbTableManager.RecipeIngredientTableAdapter.Connection = recipeConnection
                     dbTableManager.BackupDataSetBeforeUpdate = True
 
-                    updateSuccess = dbTableManager.RecipeIngredientTableAdapter.Update(recipes) > 0
+                    updateSuccess = dbTableManager.RecipeIngredientTableAdapter.Update(recipes) > 0 OrElse updateSuccess
 
                 Else
                 End If
