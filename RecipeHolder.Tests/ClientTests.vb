@@ -130,6 +130,10 @@ Public Class ClientTests
         Dim createForm = Child(Of frmCreateAccount)()
         createForm.txtFirstName.Text = Unique("Ann")
         createForm.txtLastName.Text = "Cook"
+        ' protection checked with no user name, then unchecked again
+        createForm.cbProtect.Checked = True
+        createForm.ValidateChildren()
+        createForm.cbProtect.Checked = False
         createForm.btnCreateAccount.PerformClick()
         Pump(300)
 
@@ -142,17 +146,16 @@ Public Class ClientTests
     End Sub
 
     <Test>
-    Public Sub NewAccountWithEmptyFirstNameIsRefused()
+    Public Sub NewAccountWithAnEmptyNameIsRefused()
         main.mnuNewAccount.PerformClick()
         Pump(200)
         Dim createForm = Child(Of frmCreateAccount)()
-        ' the last name is typed after the first was left empty
-        createForm.txtLastName.Focus()
-        createForm.txtLastName.Text = "Cook"
+        ' the first name is typed, the last name field is never visited
+        createForm.txtFirstName.Text = "Ann"
         createForm.btnCreateAccount.PerformClick()
         Pump(200)
 
-        StringAssert.StartsWith("First name field is required", createForm.ErrorProvider1.GetError(createForm.txtFirstName))
+        StringAssert.StartsWith("Last name field is required", createForm.ErrorProvider1.GetError(createForm.txtLastName))
         CollectionAssert.Contains(messages, "Account was not saved, there are errors")
         Assert.AreEqual("Account Error", main.toolStripStatus.Text)
         Assert.IsFalse(modGlobals.IsLoggedIn)
